@@ -1,10 +1,3 @@
-Imports System.Reflection
-Imports System.Runtime.Remoting
-Imports System.Runtime.Remoting.Activation
-Imports System.Runtime.Remoting.Messaging
-Imports System.Runtime.Remoting.Proxies
-Imports System.Runtime.Remoting.Services
-
 ' Part of the browser engine stand-in. Visual Basic cannot declare IWebBrowser's CreateNewWindow
 ' event, whose delegate returns a value, so WebBrowser implements none of Mono's interfaces itself:
 ' a Forwarder serves an interface and passes each call on to the WebBrowser member of the same
