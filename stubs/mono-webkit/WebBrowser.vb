@@ -45,7 +45,7 @@ Public Class WebBrowser
     Public Sub Go(ByVal url As String)
         If String.IsNullOrEmpty(url) Then
             url = "about:blank"
-        ElseIf Not Uri.IsWellFormedUriString(url, UriKind.Absolute) Then
+        ElseIf Not Uri.TryCreate(url, UriKind.Absolute, Nothing) Then
             url = "http://" & url
         End If
         Start(url, current + 1, True)
