@@ -29,8 +29,7 @@ Public Class Form1
     Private Sub cmdHome_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdHome.Click
         ' Keep this address the same as the Url set on wWeb in the designer, so Home returns to
         ' the page shown at start-up.
-        Dim uri As String = "http://en.wikiversity.org/wiki/Portal:Pre-school_Education/Kids_Only"
-        wWeb.Navigate(uri)
+        wWeb.Navigate("http://en.wikiversity.org/wiki/Portal:Pre-school_Education/Kids_Only")
         'typing in text in the normal webbrowser
         cboURL.Text = wWeb.Url.ToString()
     End Sub
